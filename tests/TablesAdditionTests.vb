@@ -57,7 +57,6 @@ Public Class TablesAdditionTests
                 Box(form, "RichTextBox100").Text = "10 10 20"
                 Box(form, "RichTextBox101").Text = ""
                 CType(form.Controls.Find("TabControl1", False)(0), TabControl).Refresh()
-                Application.DoEvents()
                 Assert.Null(thrown)
             End Using
         Finally
