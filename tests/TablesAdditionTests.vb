@@ -63,4 +63,24 @@ Public Class TablesAdditionTests
             RemoveHandler Application.ThreadException, handler
         End Try
     End Sub
+
+    <Fact>
+    Public Sub EachTabShowsItsLabel()
+        Using form = ShownForm()
+            Dim tabs = CType(form.Controls.Find("TabControl1", False)(0), TabControl)
+            Using bmp As New Bitmap(tabs.Width, tabs.Height)
+                tabs.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
+                For i = 0 To tabs.TabCount - 1
+                    Dim area = Rectangle.Intersect(tabs.GetTabRect(i), New Rectangle(Point.Empty, bmp.Size))
+                    Dim dark = 0
+                    For x = area.Left To area.Right - 1
+                        For y = area.Top To area.Bottom - 1
+                            If bmp.GetPixel(x, y).GetBrightness() < 0.3 Then dark += 1
+                        Next
+                    Next
+                    Assert.True(dark > 0, tabs.TabPages(i).Text & " has no label")
+                Next
+            End Using
+        End Using
+    End Sub
 End Class
