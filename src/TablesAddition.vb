@@ -57,7 +57,7 @@ Public Class TablesAddition
         Dim y As Double
 
         x = Screen.PrimaryScreen.WorkingArea.Width
-        y = Screen.PrimaryScreen.WorkingArea.Height
+        y = Screen.PrimaryScreen.WorkingArea.Bottom
 
         Me.Left = 2
         ' The form's bottom edge meets the bottom of the primary working area.

@@ -18,6 +18,7 @@ Public Class TablesAdditionTests
         Return rTb.SelectionColor
     End Function
 
+    ' .ci/run docks a panel at the top of the display, so the working area does not start at zero.
     <Fact>
     Public Sub OnLoadTheWindowSitsAtTheLeftEdgeOnTheBottomOfTheWorkingArea()
         Using form = ShownForm()
