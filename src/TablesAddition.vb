@@ -21,7 +21,7 @@ Public Class TablesAddition
 
                 ' Select text.
                 Dim start As Integer
-                Dim get_char As Char = " "c
+                Dim separator As Char = " "c
                 start = rTb.Find("+", RichTextBoxFinds.None)
                 If start >= 0 Then
                     rTb.Select(start, 1)
@@ -33,19 +33,19 @@ Public Class TablesAddition
                     rTb.SelectionColor = Color.Black
                 End If
                 Dim txt() As String = Nothing
-                txt = rTb.Text.Split(get_char)
+                txt = rTb.Text.Split(separator)
 
-                Dim lngth As Integer = 0
+                Dim offset As Integer = 0
                 ' Offsets assume one- or two-character tokens split by single spaces, and a
                 ' two-character token gets its tens digit painted red. Example: "10 + 2 = 12"
                 ' gives offsets 0, 3, 5, 7, 9, marking 0 and 9.
                 For i = 0 To UBound(txt)
                     If Len(txt(i)) = 2 Then
-                        rTb.Select(lngth, 1)
+                        rTb.Select(offset, 1)
                         rTb.SelectionColor = Color.Red
-                        lngth = lngth + 3
+                        offset = offset + 3
                     Else
-                        lngth = lngth + 2
+                        offset = offset + 2
                     End If
                 Next
             End If
