@@ -32,8 +32,7 @@ Public Class TablesAddition
                     rTb.Select(start, 1)
                     rTb.SelectionColor = Color.Black
                 End If
-                Dim txt() As String = Nothing
-                txt = rTb.Text.Split(separator)
+                Dim txt() As String = rTb.Text.Split(separator)
 
                 Dim offset As Integer = 0
                 ' Offsets assume one- or two-character tokens split by single spaces, and a
@@ -53,15 +52,9 @@ Public Class TablesAddition
     End Sub
 
     Private Sub TablesAddition_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        Dim x As Double
-        Dim y As Double
-
-        x = Screen.PrimaryScreen.WorkingArea.Width
-        y = Screen.PrimaryScreen.WorkingArea.Bottom
-
         Me.Left = 2
         ' The form's bottom edge meets the bottom of the primary working area.
-        Me.Top = y - Me.Height
+        Me.Top = Screen.PrimaryScreen.WorkingArea.Bottom - Me.Height
 
     End Sub
 End Class
